@@ -45,6 +45,7 @@ Public Class PlayListTests
         IO.File.WriteAllText(second, "")
         Dim chosen = """" & first & """ """ & second & """"
         Using form As New Form1
+            form.OpenFileDialog1.InitialDirectory = folder ' not the last folder that Mono's dialog keeps
             form.Show()
             Dim expected = form.ListBox1.Items.Cast(Of String).Concat({first, second}).ToArray()
             ChooseAndClick(form, chosen, "Open")
